@@ -39,8 +39,8 @@ Public Class playr
                 Dim iPos, i As Integer
                 i = Len(ChoicTextBox.Text)
                 ' iPos becomes the file name length. For "C:\m\a b.mp3" (12 chars) the reversed
-                ' text has "\" at 8, so iPos is 7.
-                iPos = InStr(1, LastcutTWO, "\")
+                ' text has the separator "\" at 8, so iPos is 7.
+                iPos = InStr(1, LastcutTWO, IO.Path.DirectorySeparatorChar)
                 iPos -= 1
                 ' With the example above this gives "a b.mp3", then "ab.mp3" once spaces go.
                 strName = Replace(Strings.Right(ChoicTextBox.Text, iPos).ToString, " ", "")
@@ -51,7 +51,7 @@ Public Class playr
                     Application.DoEvents()
                 End If
                 RecutBox.Text = strName.ToString
-                ' Keeps the folder with its trailing backslash, e.g. "C:\m\" from 12 - 7 = 5
+                ' Keeps the folder with its trailing separator, e.g. "C:\m\" from 12 - 7 = 5
                 ' characters.
                 LastcutBox2.Text = Strings.Left(LastcutONE.ToString, i - iPos)
                 If ChoicTextBox.Text = "" Then
