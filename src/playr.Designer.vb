@@ -32,6 +32,9 @@ Partial Class playr
         Me.PwsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KeyEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.ChoicTextBox = New System.Windows.Forms.TextBox()
         Me.LastcutBox2 = New System.Windows.Forms.TextBox()
@@ -53,7 +56,7 @@ Partial Class playr
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.PlayToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.PlayToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(523, 24)
@@ -103,6 +106,25 @@ Partial Class playr
         Me.StpToolStripMenuItem.Name = "StpToolStripMenuItem"
         Me.StpToolStripMenuItem.Size = New System.Drawing.Size(105, 22)
         Me.StpToolStripMenuItem.Text = "Stop"
+        '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.KeyEntryToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
+        'HelpToolStripMenuItem1
+        '
+        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
+        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(125, 22)
+        Me.HelpToolStripMenuItem1.Text = "Help"
+        '
+        'KeyEntryToolStripMenuItem
+        '
+        Me.KeyEntryToolStripMenuItem.Name = "KeyEntryToolStripMenuItem"
+        Me.KeyEntryToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
+        Me.KeyEntryToolStripMenuItem.Text = "Key Entry"
         '
         'OpenFileDialog1
         '
@@ -181,4 +203,7 @@ Partial Class playr
     Friend WithEvents PlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AxWindowsMediaPlayer2 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeyEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -109,5 +109,11 @@ Public Class playr
             Me.Close()
         End If
     End Sub
+    Private Sub HelpToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HelpToolStripMenuItem1.Click
+        HelpForm.Show()
+    End Sub
+    Private Sub KeyEntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KeyEntryToolStripMenuItem.Click
+        Secure1.Show()
+    End Sub
 
 End Class

@@ -24,4 +24,13 @@ Friend Module Dialogs
             End Sub
         timer.Start()
     End Sub
+
+    ' Answers the next MsgBox with OK and hands on its text.
+    Sub WhenMessage(seen As Action(Of String))
+        WhenOpen("ValvaTro",
+                 Sub(box)
+                     seen(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                     box.Controls.OfType(Of Button).First().PerformClick()
+                 End Sub)
+    End Sub
 End Module

@@ -56,11 +56,7 @@ Public Class PlayerTests
     Public Sub OpenRefusesQuicktimeNames()
         Dim message As String = Nothing
         Pick("song.m4a")
-        WhenOpen("ValvaTro",
-                 Sub(box)
-                     message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                     box.Controls.OfType(Of Button).First().PerformClick()
-                 End Sub)
+        WhenMessage(Sub(text) message = text)
         form.OpenToolStripMenuItem.PerformClick()
         Assert.Equal("Use Quicktime for playback.", message)
         Assert.Equal("", form.ChoicTextBox.Text)

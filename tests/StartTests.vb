@@ -12,7 +12,7 @@ Public Class StartTests
                      f.Close()
                  End Sub)
         Global.ValvaTro.My.MyApplication.Main(New String() {})
-        Assert.Equal({"File", "Play"}, menus)
+        Assert.Equal({"File", "Play", "Help"}, menus)
         Assert.Equal(New Drawing.Size(form.Width, form.Height - 65), player)
     End Sub
 End Class
