@@ -80,6 +80,7 @@ Public Class PlayerTests
         Assert.Equal(WMPPlayState.wmppsPlaying, State)
         Threading.Thread.Sleep(1100)
         form.PwsToolStripMenuItem.PerformClick()
+        Assert.Equal(WMPPlayState.wmppsPaused, State)
         form.PlyToolStripMenuItem1.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPlaying, State)
     End Sub
