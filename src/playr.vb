@@ -14,17 +14,17 @@ Public Class playr
             Application.DoEvents()
             ' Only the last three characters are checked, so "song.m4a" is refused here and the
             ' dialog path never reaches the player.
-            If Strings.Right(ChoicTextBox.Text, 3) = "aac" Then
+            If LCase(Strings.Right(ChoicTextBox.Text, 3)) = "aac" Then
                 ChoicTextBox.Text = ""
                 MsgBox("Use Quicktime for playback.")
                 Exit Sub
 
-            ElseIf Strings.Right(ChoicTextBox.Text, 3) = "ac3" Then
+            ElseIf LCase(Strings.Right(ChoicTextBox.Text, 3)) = "ac3" Then
                 ChoicTextBox.Text = ""
                 MsgBox("Use Quicktime for playback.")
                 Exit Sub
 
-            ElseIf Strings.Right(ChoicTextBox.Text, 3) = "m4a" Then
+            ElseIf LCase(Strings.Right(ChoicTextBox.Text, 3)) = "m4a" Then
                 ChoicTextBox.Text = ""
                 MsgBox("Use Quicktime for playback.")
                 Exit Sub
@@ -74,16 +74,16 @@ Public Class playr
 
     End Sub
     Private Sub PwsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PwsToolStripMenuItem.Click
-        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "0" Then
+        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
         Else
             'Pause
             AxWindowsMediaPlayer1.Ctlcontrols.pause()
         End If
     End Sub
     Private Sub PlyToolStripMenuItem_CLick(sender As Object, e As EventArgs) Handles PlyToolStripMenuItem1.Click
-        ' A position string of "0" is taken as nothing loaded, so Play opens the file dialog
+        ' An empty position string is taken as nothing loaded, so Play opens the file dialog
         ' instead.
-        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "0" Then
+        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
             OpenToolStripMenuItem.PerformClick()
         Else
             'Play
@@ -91,14 +91,14 @@ Public Class playr
         End If
     End Sub
     Private Sub StopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StpToolStripMenuItem.Click
-        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "0" Then
+        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
         Else
             AxWindowsMediaPlayer1.Ctlcontrols.stop()
 
         End If
     End Sub
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
-        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "0" Then
+        If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
         Else : AxWindowsMediaPlayer1.Ctlcontrols.stop()
         End If
         Me.Close()

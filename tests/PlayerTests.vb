@@ -35,10 +35,9 @@ Public Class PlayerTests
         End Get
     End Property
 
-    Private Sub OpenAndPlayASecond()
+    Private Sub OpenAndPlay()
         Pick("a b_c.mp3")
         form.OpenToolStripMenuItem.PerformClick()
-        Threading.Thread.Sleep(1100)
     End Sub
 
     <Fact>
@@ -61,6 +60,12 @@ Public Class PlayerTests
         Assert.Equal("Use Quicktime for playback.", message)
         Assert.Equal("", form.ChoicTextBox.Text)
         Assert.Equal(WMPPlayState.wmppsUndefined, State)
+        message = Nothing
+        Pick("TUNE.M4A")
+        WhenMessage(Sub(text) message = text)
+        form.OpenToolStripMenuItem.PerformClick()
+        Assert.Equal("Use Quicktime for playback.", message)
+        Assert.Equal(WMPPlayState.wmppsUndefined, State)
     End Sub
 
     <Fact>
@@ -78,7 +83,6 @@ Public Class PlayerTests
         form.PlyToolStripMenuItem1.PerformClick()
         Assert.Equal(path, form.AxWindowsMediaPlayer1.URL)
         Assert.Equal(WMPPlayState.wmppsPlaying, State)
-        Threading.Thread.Sleep(1100)
         form.PwsToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPaused, State)
         form.PlyToolStripMenuItem1.PerformClick()
@@ -86,26 +90,22 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub PausePausesButNotAtPositionZero()
-        Pick("a.mp3")
-        form.OpenToolStripMenuItem.PerformClick()
-        form.PwsToolStripMenuItem.PerformClick()
-        Assert.Equal(WMPPlayState.wmppsPlaying, State)
-        Threading.Thread.Sleep(1100)
+    Public Sub PausePauses()
+        OpenAndPlay()
         form.PwsToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPaused, State)
     End Sub
 
     <Fact>
     Public Sub StopStops()
-        OpenAndPlayASecond()
+        OpenAndPlay()
         form.StpToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsStopped, State)
     End Sub
 
     <Fact>
     Public Sub ExitStopsAndCloses()
-        OpenAndPlayASecond()
+        OpenAndPlay()
         form.ExitToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsStopped, State)
         Assert.True(form.IsDisposed)

@@ -61,10 +61,11 @@ Namespace AxWMPLib
                 Me.player = player
             End Sub
 
-            ' Seconds played, whole, as a plain number: "0" while nothing has played.
+            ' The time played as "MM:SS" ("HH:MM:SS" from an hour on); empty before play and after stop.
             Public ReadOnly Property currentPositionString As String
                 Get
-                    Return CStr(Math.Floor(player.clock.Elapsed.TotalSeconds))
+                    If Not player.clock.IsRunning AndAlso player.clock.ElapsedTicks = 0 Then Return ""
+                    Return player.clock.Elapsed.ToString(If(player.clock.Elapsed.TotalHours >= 1, "hh\:mm\:ss", "mm\:ss"))
                 End Get
             End Property
 
