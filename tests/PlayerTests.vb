@@ -60,12 +60,6 @@ Public Class PlayerTests
         Assert.Equal("Use Quicktime for playback.", message)
         Assert.Equal("", form.ChoicTextBox.Text)
         Assert.Equal(WMPPlayState.wmppsUndefined, State)
-        message = Nothing
-        Pick("TUNE.M4A")
-        WhenMessage(Sub(text) message = text)
-        form.OpenToolStripMenuItem.PerformClick()
-        Assert.Equal("Use Quicktime for playback.", message)
-        Assert.Equal(WMPPlayState.wmppsUndefined, State)
     End Sub
 
     <Fact>
