@@ -29,9 +29,9 @@ Partial Class playr
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PwsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PauseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlayToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeyEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -84,28 +84,28 @@ Partial Class playr
         '
         'PlayToolStripMenuItem
         '
-        Me.PlayToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PwsToolStripMenuItem, Me.PlyToolStripMenuItem1, Me.StpToolStripMenuItem})
+        Me.PlayToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauseToolStripMenuItem, Me.PlayToolStripMenuItem1, Me.StopToolStripMenuItem})
         Me.PlayToolStripMenuItem.Name = "PlayToolStripMenuItem"
         Me.PlayToolStripMenuItem.Size = New System.Drawing.Size(41, 20)
         Me.PlayToolStripMenuItem.Text = "Play"
         '
-        'PwsToolStripMenuItem
+        'PauseToolStripMenuItem
         '
-        Me.PwsToolStripMenuItem.Name = "PwsToolStripMenuItem"
-        Me.PwsToolStripMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.PwsToolStripMenuItem.Text = "Pause"
+        Me.PauseToolStripMenuItem.Name = "PauseToolStripMenuItem"
+        Me.PauseToolStripMenuItem.Size = New System.Drawing.Size(105, 22)
+        Me.PauseToolStripMenuItem.Text = "Pause"
         '
-        'PlyToolStripMenuItem1
+        'PlayToolStripMenuItem1
         '
-        Me.PlyToolStripMenuItem1.Name = "PlyToolStripMenuItem1"
-        Me.PlyToolStripMenuItem1.Size = New System.Drawing.Size(105, 22)
-        Me.PlyToolStripMenuItem1.Text = "Play"
+        Me.PlayToolStripMenuItem1.Name = "PlayToolStripMenuItem1"
+        Me.PlayToolStripMenuItem1.Size = New System.Drawing.Size(105, 22)
+        Me.PlayToolStripMenuItem1.Text = "Play"
         '
-        'StpToolStripMenuItem
+        'StopToolStripMenuItem
         '
-        Me.StpToolStripMenuItem.Name = "StpToolStripMenuItem"
-        Me.StpToolStripMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.StpToolStripMenuItem.Text = "Stop"
+        Me.StopToolStripMenuItem.Name = "StopToolStripMenuItem"
+        Me.StopToolStripMenuItem.Size = New System.Drawing.Size(105, 22)
+        Me.StopToolStripMenuItem.Text = "Stop"
         '
         'HelpToolStripMenuItem
         '
@@ -199,9 +199,9 @@ Partial Class playr
     Friend WithEvents LastcutBox2 As System.Windows.Forms.TextBox
     Friend WithEvents RecutBox As System.Windows.Forms.TextBox
     Friend WithEvents PlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PwsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PauseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AxWindowsMediaPlayer2 As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -68,19 +68,19 @@ Public Class playr
     ''' <summary>
     ''' Bound to the form's Load event, so the player is sized once only.
     ''' </summary>
-    Private Sub AxWindowsMediaPlayer1_MOVE(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub playr_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AxWindowsMediaPlayer1.Width = Me.Width
         AxWindowsMediaPlayer1.Height = Me.Height - 65
 
     End Sub
-    Private Sub PwsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PwsToolStripMenuItem.Click
+    Private Sub PauseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseToolStripMenuItem.Click
         If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
         Else
             'Pause
             AxWindowsMediaPlayer1.Ctlcontrols.pause()
         End If
     End Sub
-    Private Sub PlyToolStripMenuItem_CLick(sender As Object, e As EventArgs) Handles PlyToolStripMenuItem1.Click
+    Private Sub PlayToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PlayToolStripMenuItem1.Click
         ' An empty position string is taken as nothing loaded, so Play opens the file dialog
         ' instead.
         If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
@@ -90,7 +90,7 @@ Public Class playr
             AxWindowsMediaPlayer1.Ctlcontrols.play()
         End If
     End Sub
-    Private Sub StopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StpToolStripMenuItem.Click
+    Private Sub StopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StopToolStripMenuItem.Click
         If AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString = "" Then
         Else
             AxWindowsMediaPlayer1.Ctlcontrols.stop()

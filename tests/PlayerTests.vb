@@ -74,26 +74,26 @@ Public Class PlayerTests
     <Fact>
     Public Sub PlayWithNothingLoadedOpensTheDialogElseResumes()
         Dim path = Pick("a.mp3")
-        form.PlyToolStripMenuItem1.PerformClick()
+        form.PlayToolStripMenuItem1.PerformClick()
         Assert.Equal(path, form.AxWindowsMediaPlayer1.URL)
         Assert.Equal(WMPPlayState.wmppsPlaying, State)
-        form.PwsToolStripMenuItem.PerformClick()
+        form.PauseToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPaused, State)
-        form.PlyToolStripMenuItem1.PerformClick()
+        form.PlayToolStripMenuItem1.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPlaying, State)
     End Sub
 
     <Fact>
     Public Sub PausePauses()
         OpenAndPlay()
-        form.PwsToolStripMenuItem.PerformClick()
+        form.PauseToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsPaused, State)
     End Sub
 
     <Fact>
     Public Sub StopStops()
         OpenAndPlay()
-        form.StpToolStripMenuItem.PerformClick()
+        form.StopToolStripMenuItem.PerformClick()
         Assert.Equal(WMPPlayState.wmppsStopped, State)
     End Sub
 
