@@ -34,8 +34,8 @@ Partial Class Secure1
         Me.Label1 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MyCmptrMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.xitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MyComputerMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -133,22 +133,22 @@ Partial Class Secure1
         '
         'ExitToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyCmptrMenuItem, Me.xitMenuItem})
+        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyComputerMenuItem, Me.ExitMenuItem})
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'MyCmptrMenuItem
+        'MyComputerMenuItem
         '
-        Me.MyCmptrMenuItem.Name = "MyCmptrMenuItem"
-        Me.MyCmptrMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.MyCmptrMenuItem.Text = "My Computer"
+        Me.MyComputerMenuItem.Name = "MyComputerMenuItem"
+        Me.MyComputerMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.MyComputerMenuItem.Text = "My Computer"
         '
-        'xitMenuItem
+        'ExitMenuItem
         '
-        Me.xitMenuItem.Name = "xitMenuItem"
-        Me.xitMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.xitMenuItem.Text = "Exit"
+        Me.ExitMenuItem.Name = "ExitMenuItem"
+        Me.ExitMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ExitMenuItem.Text = "Exit"
         '
         'Secure1
         '
@@ -186,6 +186,6 @@ Partial Class Secure1
     Friend WithEvents Label1 As Label
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents MyCmptrMenuItem As ToolStripMenuItem
-    Friend WithEvents xitMenuItem As ToolStripMenuItem
+    Friend WithEvents MyComputerMenuItem As ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As ToolStripMenuItem
 End Class

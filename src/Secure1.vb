@@ -40,13 +40,13 @@ Public Class Secure1
         MsgBox("Program unlocked. Congratulations" & vbCr & "Please restart the progam.")
     End Sub
 
-    Private Sub MyCmptrMenuItem_Click(sender As Object, e As EventArgs) Handles MyCmptrMenuItem.Click
+    Private Sub MyComputerMenuItem_Click(sender As Object, e As EventArgs) Handles MyComputerMenuItem.Click
         Dim computername As String
         computername = My.Computer.Name
         MsgBox("Send this when ordering " & vbCr & computername.ToString)
     End Sub
 
-    Private Sub xitMenuItem_Click(sender As Object, e As EventArgs) Handles xitMenuItem.Click
+    Private Sub ExitMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click
         Me.Close()
 
     End Sub

@@ -85,13 +85,13 @@ Public Class KeyEntryAndHelpTests
     Public Sub MyComputerShowsThisComputersName()
         Dim message As String = Nothing
         WhenMessage(Sub(text) message = text)
-        key.MyCmptrMenuItem.PerformClick()
+        key.MyComputerMenuItem.PerformClick()
         Assert.Equal("Send this when ordering " & vbCr & Environment.MachineName, message)
     End Sub
 
     <Fact>
     Public Sub ExitCloses()
-        key.xitMenuItem.PerformClick()
+        key.ExitMenuItem.PerformClick()
         Assert.True(key.IsDisposed)
     End Sub
 End Class
