@@ -9,7 +9,7 @@ Public Class playr
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             '''== players present file name
-            ChoicTextBox.Text = OpenFileDialog1.FileName.ToString
+            ChoicTextBox.Text = OpenFileDialog1.FileName
             OpenFileDialog1.Dispose()
             Application.DoEvents()
             ' Only the last three characters are checked, so "song.m4a" is refused here and the
@@ -35,7 +35,7 @@ Public Class playr
                 Dim LastcutONE As String
                 Dim LastcutTWO As String
                 LastcutONE = (ChoicTextBox.Text)
-                LastcutTWO = StrReverse(ChoicTextBox.Text.ToString)
+                LastcutTWO = StrReverse(ChoicTextBox.Text)
                 Dim iPos, i As Integer
                 i = Len(ChoicTextBox.Text)
                 ' iPos becomes the file name length. For "C:\m\a b.mp3" (12 chars) the reversed
@@ -43,22 +43,22 @@ Public Class playr
                 iPos = InStr(1, LastcutTWO, IO.Path.DirectorySeparatorChar)
                 iPos -= 1
                 ' With the example above this gives "a b.mp3", then "ab.mp3" once spaces go.
-                strName = Replace(Strings.Right(ChoicTextBox.Text, iPos).ToString, " ", "")
+                strName = Replace(Strings.Right(ChoicTextBox.Text, iPos), " ", "")
                 Application.DoEvents()
-                strName = Replace(strName.ToString, "_", "")
+                strName = Replace(strName, "_", "")
 
-                If System.IO.File.Exists(strName.ToString) = False Then 'To just validate if the file exists or not.
+                If System.IO.File.Exists(strName) = False Then 'To just validate if the file exists or not.
                     Application.DoEvents()
                 End If
-                RecutBox.Text = strName.ToString
+                RecutBox.Text = strName
                 ' Keeps the folder with its trailing separator, e.g. "C:\m\" from 12 - 7 = 5
                 ' characters.
-                LastcutBox2.Text = Strings.Left(LastcutONE.ToString, i - iPos)
+                LastcutBox2.Text = Strings.Left(LastcutONE, i - iPos)
                 If ChoicTextBox.Text = "" Then
                 Else
                     ' Playback uses the unaltered full path, not the name with spaces and
                     ' underscores removed.
-                    AxWindowsMediaPlayer1.URL = LastcutONE.ToString
+                    AxWindowsMediaPlayer1.URL = LastcutONE
                 End If
                 AxWindowsMediaPlayer1.Ctlcontrols.play()
             End If
